@@ -10,7 +10,7 @@ Public Class Form1
     ''' Writes the first panel's value to the serial module, then the second panel's value to the
     ''' local-bus module.
     ''' </summary>
-    Private Sub btnWrite_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
+    Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
         Dim slot As Integer = CInt(Me.cmbSlot.Text)
         Dim ch As Integer = CInt(txtChannel.Text)
         ' Parsed as hex, so "FF" gives 255 and sets the low 8 outputs. Empty text, non-hex text or
@@ -74,7 +74,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same as btnWrite_Click_1, but the serial module goes through WriteDO_MF. The local-bus
+    ''' Same as btnWrite_Click, but the serial module goes through WriteDO_MF. The local-bus
     ''' module still uses WriteDO.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
